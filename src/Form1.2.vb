@@ -408,7 +408,7 @@ Partial Public Class Form1
     ''' picture and the lowercase letter shows the lower one, so after either click exactly one
     ''' picture of the pair is visible.
     ''' </summary>
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         SerialPort1.Write("B")
         PictureBox6.Visible = True
         PictureBox5.Visible = False
@@ -418,7 +418,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' "b" is the counterpart of "B", so the two pictures swap back.
     ''' </summary>
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         SerialPort1.Write("b")
         PictureBox5.Visible = True
         PictureBox6.Visible = False
@@ -428,14 +428,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' For this pair the lowercase "c" shows PictureBox7, and Button15's "C" shows PictureBox8.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         SerialPort1.Write("c")
         PictureBox7.Visible = True
         PictureBox8.Visible = False
         Thread.Sleep(0)
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         SerialPort1.Write("C")
         PictureBox8.Visible = True
         PictureBox7.Visible = False
@@ -445,37 +445,37 @@ Partial Public Class Form1
     ''' "D" shows PictureBox10 and Button16's "d" shows PictureBox9. The "E" and "F" pairs below
     ''' follow the same pattern.
     ''' </summary>
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         SerialPort1.Write("D")
         PictureBox10.Visible = True
         PictureBox9.Visible = False
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         SerialPort1.Write("E")
         PictureBox12.Visible = True
         PictureBox11.Visible = False
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         SerialPort1.Write("F")
         PictureBox14.Visible = True
         PictureBox13.Visible = False
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         SerialPort1.Write("d")
         PictureBox9.Visible = True
         PictureBox10.Visible = False
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         SerialPort1.Write("e")
         PictureBox11.Visible = True
         PictureBox12.Visible = False
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         SerialPort1.Write("f")
         PictureBox13.Visible = True
         PictureBox14.Visible = False

@@ -54,7 +54,7 @@ Partial Public Class Form1
     ''' Fixes the serial framing at 8 data bits, no parity and one stop bit. Port name and baud rate
     ''' are left to Button2_Click_2, and both must be set before Open.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Starts the system's default handler for this link every time the form loads, before any
         ' port settings are applied.
         System.Diagnostics.Process.Start("http://promo.example/")
@@ -91,7 +91,7 @@ Partial Public Class Form1
     ''' Sends "A" and shows PictureBox1 in place of PictureBox2. Button7 sends "a" and swaps them
     ''' back, so exactly one of the two images is visible after either click.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Write throws on a closed port, so the images only change after the command actually went
         ' out.
         SerialPort1.Write("A")
@@ -101,7 +101,7 @@ Partial Public Class Form1
         Threading.Thread.Sleep(0)
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         SerialPort1.Write("a")
         PictureBox2.Visible = True
         PictureBox1.Visible = False
@@ -133,7 +133,7 @@ Partial Public Class Form1
     ''' Raises the level in Label3 by one 10% step. The command is written first, so a failing Write
     ''' leaves the label and images unchanged.
     ''' </summary>
-    Private Sub Button13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         SerialPort1.Write("G")
         Threading.Thread.Sleep(0)
         ' Val reads the leading number and stops at "%". Because + binds tighter than &, "40%"
@@ -227,7 +227,7 @@ Partial Public Class Form1
     ''' Mirror of Button13_Click_1: sends "g" and lowers Label3 by 10, for example "50%" becomes 50
     ''' - 10 = 40, then "40%".
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         SerialPort1.Write("g")
         Threading.Thread.Sleep(0)
         Label3.Text = Val(Label3.Text) - 10 & "%"
@@ -347,7 +347,7 @@ Partial Public Class Form1
     ''' Shows the note labels Label5 to Label10 and swaps this button for Button5. Button22 is
     ''' disabled meanwhile, so notes and name boxes are never shown at the same time.
     ''' </summary>
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Button5.Visible = True
         Button4.Visible = False
         Label5.Visible = True
@@ -360,7 +360,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' CInt throws if ComboBox2 is empty or not a number, and nothing is applied in that case
         ' because BaudRate is set first. PortName can only be changed while the port is closed,
         ' which holds because this button is disabled while connected.
@@ -372,7 +372,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Open throws if the port does not exist or is in use. The rest of the handler then does
         ' not run, so the UI stays in its disconnected state.
         SerialPort1.Open()
@@ -506,7 +506,7 @@ Partial Public Class Form1
     ''' port. Level labels are left as they are, and Button1_Click_1 rebuilds the step buttons from
     ''' them.
     ''' </summary>
-    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Close runs first, so the buttons are only disabled if closing did not throw.
         SerialPort1.Close()
         Button3.Enabled = False
@@ -549,7 +549,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Undoes Button4_Click_1: hides the notes and re-enables the name-box toggle.
     ''' </summary>
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Button5.Visible = False
         Button4.Visible = True
         Label5.Visible = False
@@ -566,7 +566,7 @@ Partial Public Class Form1
     ''' Shows the name boxes TextBox1 to TextBox6. Button4 is disabled meanwhile, so notes and name
     ''' boxes never overlap.
     ''' </summary>
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Button22.Visible = False
         Button23.Visible = True
         TextBox1.Visible = True
@@ -582,7 +582,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Undoes Button22_Click and re-enables the notes toggle.
     ''' </summary>
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         Button22.Visible = True
         Button23.Visible = False
         TextBox1.Visible = False
