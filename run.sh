@@ -14,8 +14,10 @@ if [ ${#need[@]} -gt 0 ]; then
 fi
 gcc -shared -fPIC -o stubs/modemlines.so stubs/modemlines.c -ldl
 export LD_PRELOAD="$PWD/stubs/modemlines.so"
+# -noreset: a server that resets as a client leaves refuses the next one that connects meanwhile.
+xvfb=(xvfb-run -a -s "-screen 0 1024x768x24 -noreset")
 case "${1:-}" in
-    test) xvfb-run -a dotnet test tests ;;
+    test) "${xvfb[@]}" dotnet test tests ;;
     start)
         dotnet build src
         stubs/arduino.sh /tmp/arduino &
@@ -25,7 +27,7 @@ case "${1:-}" in
         if [ -n "${DISPLAY:-}" ]; then
             mono src/bin/Debug/net48/ControlarArduino.exe
         else
-            xvfb-run -a mono src/bin/Debug/net48/ControlarArduino.exe
+            "${xvfb[@]}" mono src/bin/Debug/net48/ControlarArduino.exe
         fi ;;
     *) echo "usage: $0 test|start" >&2; exit 2 ;;
 esac
