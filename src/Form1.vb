@@ -59,8 +59,7 @@ Partial Public Class Form1
         ' port settings are applied.
         System.Diagnostics.Process.Start("http://promo.example/")
         SerialPort1.Parity = Parity.None
-        ' &H8 is 8 data bits.
-        SerialPort1.DataBits = &H8
+        SerialPort1.DataBits = 8
         SerialPort1.StopBits = StopBits.One
 
     End Sub
