@@ -404,7 +404,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each switched output uses a letter pair. The uppercase letter shows the higher-numbered
+    ''' Outputs B to F each use a letter pair. The uppercase letter shows the higher-numbered
     ''' picture and the lowercase letter shows the lower one, so after either click exactly one
     ''' picture of the pair is visible.
     ''' </summary>
